@@ -670,8 +670,9 @@ Public Class Form1
         'build arduino sketch
         If ComboBox1.SelectedIndex = 0 Then
             ' Index 0 is "Character size: 5 by 7". Only S1 to S7 are joined here, so any set cells
-            ' in 36 to 40 are dropped. The size in brackets must match the number of rows joined.
-            TextBox1.Text &= "byte newChar[7] = {" & vbCrLf
+            ' in 36 to 40 are dropped. The array still holds eight bytes, as createChar reads eight,
+            ' so the eighth row is left zero.
+            TextBox1.Text &= "byte newChar[8] = {" & vbCrLf
             TextBox1.Text &= S9 & S1 & "," & vbCrLf & S9 & S2 & "," & vbCrLf & S9 & S3 & "," & vbCrLf & S9 & S4 & "," & vbCrLf & S9 & S5 & "," & vbCrLf & S9 & S6 & "," & vbCrLf & S9 & S7 'base b 5 by 7
         Else
             ' Index 1, or the -1 seen before the combo is first set, emits all eight rows.

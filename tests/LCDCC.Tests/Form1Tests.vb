@@ -8,9 +8,12 @@ Public Class Form1Tests
 
     Private Const Indent As String = "        "
 
-    ''' <summary>The character array as Create writes it, from its rows.</summary>
+    ''' <summary>
+    ''' The character array as Create writes it, from its rows: eight bytes, as createChar reads
+    ''' eight, with seven rows or eight.
+    ''' </summary>
     Private Shared Function CharArray(ParamArray rows() As String) As String
-        Return "byte newChar[" & rows.Length & "] = {" & vbCrLf & Indent & String.Join("," & vbCrLf & Indent, rows) & vbCrLf & "};" & vbCrLf
+        Return "byte newChar[8] = {" & vbCrLf & Indent & String.Join("," & vbCrLf & Indent, rows) & vbCrLf & "};" & vbCrLf
     End Function
 
     Private Shared Function Cell(form As Form1, n As Integer) As PictureBox
