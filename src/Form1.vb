@@ -28,7 +28,7 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The version comes from the assembly information, and the date from ProgDate.
-        Me.Text = "LCD Character Creator for Arduino v" & String.Format("{0}", My.Application.Info.Version.ToString) & " (" & ProgDate & ") - FREEWARE"
+        Me.Text = "LCD Character Creator for Arduino v" & My.Application.Info.Version.ToString & " (" & ProgDate & ") - FREEWARE"
         Label1.Text = "Copyright © 2017-" & Year(Now).ToString & " Jordan Reed - All rights reserved."
 
         'initialise LCD variables
