@@ -596,7 +596,7 @@ Public Class Form1
     Private Sub Create()
 
         ' Indent placed before each row of the emitted array.
-        Dim S9 As String = "        "
+        Dim Indent As String = "        "
 
         'define header content
         If RadioButton1.Checked Then TextBox1.Text = "#include <LiquidCrystal.h>" & vbCrLf & vbCrLf
@@ -673,11 +673,11 @@ Public Class Form1
             ' in 36 to 40 are dropped. The array still holds eight bytes, as createChar reads eight,
             ' so the eighth row is left zero.
             TextBox1.Text &= "byte newChar[8] = {" & vbCrLf
-            TextBox1.Text &= S9 & S1 & "," & vbCrLf & S9 & S2 & "," & vbCrLf & S9 & S3 & "," & vbCrLf & S9 & S4 & "," & vbCrLf & S9 & S5 & "," & vbCrLf & S9 & S6 & "," & vbCrLf & S9 & S7 'base b 5 by 7
+            TextBox1.Text &= Indent & S1 & "," & vbCrLf & Indent & S2 & "," & vbCrLf & Indent & S3 & "," & vbCrLf & Indent & S4 & "," & vbCrLf & Indent & S5 & "," & vbCrLf & Indent & S6 & "," & vbCrLf & Indent & S7 'base b 5 by 7
         Else
             ' Index 1, or the -1 seen before the combo is first set, emits all eight rows.
             TextBox1.Text &= "byte newChar[8] = {" & vbCrLf
-            TextBox1.Text &= S9 & S1 & "," & vbCrLf & S9 & S2 & "," & vbCrLf & S9 & S3 & "," & vbCrLf & S9 & S4 & "," & vbCrLf & S9 & S5 & "," & vbCrLf & S9 & S6 & "," & vbCrLf & S9 & S7 & "," & vbCrLf & S9 & S8 'base b 5 by 8
+            TextBox1.Text &= Indent & S1 & "," & vbCrLf & Indent & S2 & "," & vbCrLf & Indent & S3 & "," & vbCrLf & Indent & S4 & "," & vbCrLf & Indent & S5 & "," & vbCrLf & Indent & S6 & "," & vbCrLf & Indent & S7 & "," & vbCrLf & Indent & S8 'base b 5 by 8
         End If
         ' The last row has no trailing line break, so the closing brace line supplies it.
         TextBox1.Text &= vbCrLf & "};" & vbCrLf & vbCrLf
