@@ -10,10 +10,10 @@ Public Class Form1
     Private fTemp As String = Path.GetTempPath()
 
     'variables for arduino sketch creation
-    Dim B1, B2, B3, B4, B5, B6, B7, B8, B9, B10, B11, B12, B13, B14, B15, B16, B17, B18, B19, B20 As String
     ''' <summary>
     ''' B1 to B40 hold "1" or "0" for each grid cell, in cell-number order.
     ''' </summary>
+    Dim B1, B2, B3, B4, B5, B6, B7, B8, B9, B10, B11, B12, B13, B14, B15, B16, B17, B18, B19, B20 As String
     Dim B21, B22, B23, B24, B25, B26, B27, B28, B29, B30, B31, B32, B33, B34, B35, B36, B37, B38, B39, B40 As String
     ''' <summary>
     ''' S1 to S8 each hold "0B" plus five bits. Row n is built from cells 5n-4 to 5n.
